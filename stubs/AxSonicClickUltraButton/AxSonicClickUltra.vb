@@ -328,12 +328,13 @@ Namespace AxSonicClickUltraButton
             SetState(SonicClickUltraButton.ButtonStatesSC.Normal)
         End Sub
 
-        ' Mono hands the wheel to the focused control, so a click gives the button the focus.
+        ' Mono hands the wheel to the focused control, so a click gives the button the focus. A press
+        ' on the arrow part goes to ArrowMouseDown while it has a handler, and else presses the button.
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             MyBase.OnMouseDown(e)
             Focus()
             If e.Button <> MouseButtons.Left Then Return
-            If HasArrow AndAlso e.X >= Width - ArrowStrip Then
+            If ArrowMouseDownEvent IsNot Nothing AndAlso e.X >= Width - ArrowStrip Then
                 RaiseEvent ArrowMouseDown(Me, New __SonicClickUltra_ArrowMouseDownEvent())
             Else
                 mPressed = True

@@ -38,7 +38,7 @@ Public Class Features2Tests
         Paint(colours)
         Assert.Equal({Color.Blue, Color.Yellow}, {colours.z_CaptionColor, colours.z_BorderColor1})
         Assert.Equal(7, colours.z_ArrowSize)
-        Press(colours, 5, 5)
+        Press(colours, colours.Width - 2, 5)
         Paint(colours)
         Assert.Equal({Color.Green, Color.Red}, {colours.z_CaptionColor, colours.z_BorderColor1})
         Send(colours, "OnMouseLeave", EventArgs.Empty)
